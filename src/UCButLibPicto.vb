@@ -100,6 +100,7 @@ Public Class UCButLibPicto
 
         ' Draw the text.
         g.DrawString(Me.cboIcon.Items(e.Index), Me.cboIcon.Font, text_brush, e.Bounds.X + 30, e.Bounds.Y + 7)
+        If Me.Enabled = False Then text_brush.Dispose()
 
         ' Draw the picture.
         Try
