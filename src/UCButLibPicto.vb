@@ -65,7 +65,7 @@ Public Class UCButLibPicto
     Private Sub UcLibColorCombo1_EndPaletteChanged() Handles UcLibColorCombo1.EndPaletteChanged
         RaiseEvent EndPalette1Changed()
     End Sub
-    Private Sub UcLibColorCombo2_PaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
+    Private Sub UcLibColorCombo2_EndPaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
         RaiseEvent EndPalette2Changed()
     End Sub
 

@@ -57,7 +57,7 @@ Public Class UCButLibStandard
         RaiseEvent EndPalette1Changed()
     End Sub
 
-    Private Sub UcLibColorCombo2_PaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
+    Private Sub UcLibColorCombo2_EndPaletteChanged() Handles UcLibColorCombo2.EndPaletteChanged
         RaiseEvent EndPalette2Changed()
     End Sub
     ''' <summary>
