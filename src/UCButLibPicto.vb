@@ -93,9 +93,8 @@ Public Class UCButLibPicto
         End If
 
         If Me.Enabled = False Then
-            ' A disabled control draws its text in light gray (192,192,192) whatever the selection
-            ' state.
-            text_brush = New SolidBrush(System.Drawing.Color.FromArgb(CType(255, Byte), CType(192, Byte), CType(192, Byte), CType(192, Byte)))
+            ' A disabled control draws its text in silver whatever the selection state.
+            text_brush = New SolidBrush(System.Drawing.Color.Silver)
         End If
 
         ' Draw the text.
@@ -106,7 +105,7 @@ Public Class UCButLibPicto
         Try
             ' Items and ImageListPicto images are matched by index, 18 of each; if an index has no
             ' image, only the text is drawn.
-            g.DrawImage(Me.ImageListPicto.Images.Item(e.Index), e.Bounds.X + 2, e.Bounds.Y + 1 + 1, 22, 22)
+            g.DrawImage(Me.ImageListPicto.Images.Item(e.Index), e.Bounds.X + 2, e.Bounds.Y + 2, 22, 22)
 
         Catch
         End Try
